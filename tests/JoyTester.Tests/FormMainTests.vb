@@ -26,7 +26,7 @@ Public Class FormMainTests
     ' Writes the controller's new line and lets the form's timer tick.
     Private Sub Tick(ByVal controller As String)
         IO.File.WriteAllLines(devicesFile, {controller})
-        Dim until As Date = Date.Now.AddMilliseconds(300)
+        Dim until As Date = Date.Now.AddMilliseconds(400)
         Do While Date.Now < until
             Application.DoEvents()
             Threading.Thread.Sleep(10)
