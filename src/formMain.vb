@@ -74,9 +74,9 @@ Public Class formMain
 
         'resolve vid and pid from TypeName
         Dim vid As String = devProperties.TypeName.Split("&"c)(0).Replace("VID_", "0x")
-        ' Expects TypeName like "VID_1234&PID_5678", giving "0x1234" and "0x5678". Without an "&",
-        ' index (1) throws, and nothing here catches it.
-        Dim pid As String = devProperties.TypeName.Split("&"c)(1).Replace("PID_", "0x")
+        ' Expects TypeName like "VID_1234&PID_5678", giving "0x1234" and "0x5678". Without an "&"
+        ' there is no PID part, and the PID stays empty.
+        Dim pid As String = If(devProperties.TypeName.Contains("&"), devProperties.TypeName.Split("&"c)(1).Replace("PID_", "0x"), "")
 
         txtJoyInfo.Text = "Properties: " & vbCrLf & _
                           "Product name: " & devProperties.ProductName & vbCrLf & _

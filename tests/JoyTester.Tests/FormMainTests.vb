@@ -72,7 +72,7 @@ Public Class FormMainTests
 
     <Fact>
     Public Sub ChoosingAControllerShowsItsProperties()
-        Start(Pad, Stick)
+        Start(Pad, Stick, "Old;VID_0583;Joystick;2;4;0;0;0;0;-1;")
         form.cmbJoystick.SelectedIndex = 1
         Assert.Equal("Properties: " & vbCrLf & "Product name: Stick" & vbCrLf & "VID: 0x044F" & vbCrLf & "PID: 0xB10A" & vbCrLf & vbCrLf &
                      "Capabilities: " & vbCrLf & "Number of axes: 3" & vbCrLf & "Number of buttons: 13" & vbCrLf & "Number of POVs: 2" & vbCrLf & vbCrLf &
@@ -81,6 +81,10 @@ Public Class FormMainTests
         Dim key As New KeyPressEventArgs("1"c)
         GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(form.cmbJoystick, {key})
         Assert.True(key.Handled)
+        ' A type name without "&" has no PID; the rest still shows and polling starts.
+        form.cmbJoystick.SelectedIndex = 2
+        Assert.StartsWith("Properties: " & vbCrLf & "Product name: Old" & vbCrLf & "VID: 0x0583" & vbCrLf & "PID: " & vbCrLf, form.txtJoyInfo.Text)
+        Assert.True(form.Timer1.Enabled)
     End Sub
 
     <Fact>
