@@ -56,6 +56,11 @@ Public Class formMain
         Dim selectedJoystick As Guid
         selectedJoystick = CType(Joyguis.Item(cmbJoystick.SelectedIndex), Guid)
 
+        ' Release the controller chosen before, so that it does not stay acquired.
+        If joystickDevice IsNot Nothing Then
+            joystickDevice.Unacquire()
+            joystickDevice.Dispose()
+        End If
         joystickDevice = New Device(selectedJoystick)
         ' Tell DirectInput that we want Background+NonExclusive access to the data
         ' The cooperative level must be set before the device is acquired

@@ -2,6 +2,7 @@
 ' Manager reads; Poll reads the file again, so that an edited line shows as the new state.
 
 Public Class Device
+    Implements IDisposable
 
     Private ReadOnly info As DeviceInstance
     Private acquired As Boolean
@@ -29,6 +30,15 @@ Public Class Device
 
     Public Sub Acquire()
         acquired = True
+    End Sub
+
+    Public Sub Unacquire()
+        acquired = False
+    End Sub
+
+    ' The file's controllers hold no handle; a released device is no longer acquired.
+    Public Sub Dispose() Implements IDisposable.Dispose
+        acquired = False
     End Sub
 
     Public ReadOnly Property Caps As DeviceCaps
