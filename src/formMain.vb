@@ -117,8 +117,9 @@ Public Class formMain
 
     Private Sub joystickPolling()
 
-        ' The empty Catch drops any failure and skips the rest of this tick; the next tick tries
-        ' again. This includes ticks before a device is opened, since the timer starts enabled.
+        ' The Catch skips the rest of this tick and acquires the device again, since lost input (an
+        ' unplugged controller) ends its acquisition; the next tick polls again. This includes
+        ' ticks before a device is opened, since the timer starts enabled.
         Try
 
             'poll the joystick for state changes
@@ -248,7 +249,10 @@ Public Class formMain
             End If
 
         Catch ex As Exception
-
+            Try
+                joystickDevice.Acquire()
+            Catch
+            End Try
         End Try
 
     End Sub

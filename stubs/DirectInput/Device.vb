@@ -28,7 +28,9 @@ Public Class Device
     Public Sub SetDataFormat(ByVal format As DeviceDataFormat)
     End Sub
 
+    ' A controller that is gone from the file can't be acquired.
     Public Sub Acquire()
+        Find(info.InstanceGuid)
         acquired = True
     End Sub
 
@@ -59,9 +61,12 @@ Public Class Device
         End Get
     End Property
 
+    ' A controller gone from the file (unplugged) loses its acquisition, as in DirectInput.
     Public Sub Poll()
         If Not acquired Then Throw New InvalidOperationException("The device is not acquired.")
+        acquired = False
         state = Find(info.InstanceGuid).State
+        acquired = True
     End Sub
 
     Public ReadOnly Property CurrentJoystickState As JoystickState
