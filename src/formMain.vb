@@ -5,7 +5,7 @@ Public Class formMain
     ''' <summary>
     ''' Instance GUIDs of the enumerated controllers, one per combo entry.
     ''' </summary>
-    Dim Joyguis As New ArrayList()
+    Dim joystickGuids As New ArrayList()
 
     Private Sub formMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
@@ -37,12 +37,12 @@ Public Class formMain
                 iCounter += 1
                 di = CType(devicesList.Current, DeviceInstance)
                 arr.Add(iCounter.ToString() & " : " & di.ProductName.Trim() & " (" & di.DeviceType.ToString() & ")")
-                ' Joyguis is filled in the same order as arr, so a combo index is also an index
-                ' into Joyguis.
-                Joyguis.Add(di.InstanceGuid)
+                ' joystickGuids is filled in the same order as arr, so a combo index is also an index
+                ' into joystickGuids.
+                joystickGuids.Add(di.InstanceGuid)
             End While
-            ' Joyguis must already be filled here. Binding raises SelectedIndexChanged, which
-            ' opens the first device through Joyguis(SelectedIndex).
+            ' joystickGuids must already be filled here. Binding raises SelectedIndexChanged, which
+            ' opens the first device through joystickGuids(SelectedIndex).
             cmbJoystick.DataSource = arr
         Else
             MessageBox.Show("No Joystick found!", "Warning", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -54,7 +54,7 @@ Public Class formMain
     Private Sub JoySelectFromCombo()
 
         Dim selectedJoystick As Guid
-        selectedJoystick = CType(Joyguis.Item(cmbJoystick.SelectedIndex), Guid)
+        selectedJoystick = CType(joystickGuids.Item(cmbJoystick.SelectedIndex), Guid)
 
         ' Release the controller chosen before, so that it does not stay acquired.
         If joystickDevice IsNot Nothing Then
